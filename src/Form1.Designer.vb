@@ -543,7 +543,7 @@ Partial Class Form1
         'LadeDialog
         '
         Me.LadeDialog.FileName = "*.csv"
-        Me.LadeDialog.Filter = """Sim-Dateien|*.csv"""
+        Me.LadeDialog.Filter = "Sim-Dateien|*.csv"
         Me.LadeDialog.Title = "Simulator-Datei auswählen."
         '
         'SpeedPictureBox
