@@ -590,6 +590,14 @@ Public Class Form1
                 ObjektYLabel.Text = VariablenBox.Items.Item(Val(ObjektYBox.Text) - 1)
             Else : Datenok = False
             End If
+            If Val(Objekt2XBox.Text) <= VariablenBox.Items.Count And Val(Objekt2XBox.Text) > 0 Then
+                Objekt2XLabel.Text = VariablenBox.Items.Item(Val(Objekt2XBox.Text) - 1)
+            Else : Datenok = False
+            End If
+            If Val(Objekt2YBox.Text) <= VariablenBox.Items.Count And Val(Objekt2YBox.Text) > 0 Then
+                Objekt2YLabel.Text = VariablenBox.Items.Item(Val(Objekt2YBox.Text) - 1)
+            Else : Datenok = False
+            End If
 
         Else : Datenok = False
         End If
