@@ -81,6 +81,10 @@ Public Class JobTests
         Assert.Equal(Color.Black.ToArgb, balken.GetPixel(50, 50).ToArgb)
         Assert.Equal(Color.Black.ToArgb, balken.GetPixel(50, 100).ToArgb)
         Assert.Equal(Color.White.ToArgb, balken.GetPixel(50, 49).ToArgb)
+        ' A standing car: speed and position are the same in every row.
+        IO.File.WriteAllText(pfad, "Zeit;Tempo;Gas;AutoX;AutoY;Obj1X;Obj1Y;Obj2X;Obj2Y" & vbLf & "0;0;1;500;700;0;0;0;0" & vbLf & "10;0;2;500;700;0;0;0;0" & vbLf)
+        form.VariablenKnopf.PerformClick()
+        Assert.Equal({"2 Werte.", "0", "500", "700"}, {form.AnzeigeAnzahlLabel.Text, form.SpeedMaxLabel.Text, form.Kartexminlabel.Text, form.KarteYMaxLabel.Text})
     End Sub
 
     <Fact>
@@ -100,6 +104,9 @@ Public Class JobTests
 
     <Fact>
     Public Sub RouteSpieltAufDerKarte()
+        ' Before a file is loaded Play does nothing.
+        form.PlayKnopf.PerformClick()
+        Assert.False(form.RouteTimer.Enabled)
         DateiWaehlen()
         form.VariablenKnopf.PerformClick()
         form.PlayKnopf.PerformClick()
@@ -130,6 +137,8 @@ Public Class JobTests
 
     <Fact>
     Public Sub FahransichtZeigtAbstaende()
+        form.MalPlayKnopf.PerformClick()
+        Assert.False(form.MalTimer.Enabled)
         DateiWaehlen()
         form.VariablenKnopf.PerformClick()
         form.MalPlayKnopf.PerformClick()
@@ -157,6 +166,8 @@ Public Class JobTests
 
     <Fact>
     Public Sub SkalierenZeichnetImNeuenAusschnitt()
+        ' Before a file is loaded there is nothing to scale.
+        form.SkalierKnopf.PerformClick()
         DateiWaehlen()
         form.VariablenKnopf.PerformClick()
         ' The left x box holds the x maximum, as the view is mirrored in x.

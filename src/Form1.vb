@@ -247,7 +247,9 @@ Public Class Form1
     Private Sub PlayKnopf_Click(sender As Object, e As EventArgs) Handles PlayKnopf.Click
         ' The first press starts at the row in sprungBox. Later presses keep the position and only
         ' refresh the step, which also turns a backward run forward again and picks up a changed
-        ' factor.
+        ' factor. Before a file is loaded Takt is 0 and no step can be formed, so Play does
+        ' nothing.
+        If Takt <= 0 Then Exit Sub
         If RouteAktiv = False Then
             ' Play button startet den Timer der Route'
             RouteAktiv = True
@@ -293,6 +295,7 @@ Public Class Form1
 
     Private Sub SkalierKnopf_Click(sender As Object, e As EventArgs) Handles SkalierKnopf.Click
         ' Hier wird das Skalieren der Balkenanzeige vorgezogen'
+        If Takt <= 0 Then Exit Sub
         MalXMax = (Val(FahrMinXLabel.Text))
         MalYMax = (Val(FahrMaxYLabel.Text))
 
@@ -351,6 +354,7 @@ Public Class Form1
 
     Private Sub MalPlayKnopf_Click(sender As Object, e As EventArgs) Handles MalPlayKnopf.Click
         ' hier ist die abhängigkeit des malens vom Abspielen der karte
+        If Takt <= 0 Then Exit Sub
         If MalenAktiv = False Then
             Dim calori As Integer
             Dim caloristart As Integer = Val(StartSprungBox.Text)
@@ -506,53 +510,56 @@ Public Class Form1
             DatMin(Spalte) = 100000000.0
         Next
         ' The header was already consumed by the ReadLine above. Rows beyond maxzeile are ignored.
-        While Lesen.EndOfStream = False And Wo < maxzeile
-            Zeile = Lesen.ReadLine
-            SplitString = Split(Zeile, ";")
-            Wo = Wo + 1
-            For Spalte = 1 To maxspalte
-                Select Case Spalte
-                    ' Einlesen der Daten von der CSV-Datei
+        Try
+            While Lesen.EndOfStream = False And Wo < maxzeile
+                Zeile = Lesen.ReadLine
+                SplitString = Split(Zeile, ";")
+                Wo = Wo + 1
+                For Spalte = 1 To maxspalte
+                    Select Case Spalte
+                        ' Einlesen der Daten von der CSV-Datei
 
-                    Case 1
-                        ' Column boxes are 1-based like the numbered list, hence the -1. Every row
-                        ' must have at least as many fields as the highest chosen column. Val
-                        ' reads a leading number with '.' as the decimal separator, regardless of
-                        ' culture.
-                        daten(Wo, Spalte) = Val(SplitString(CInt(ZeitBox.Text) - 1))
-                    Case 2
-                        daten(Wo, Spalte) = Val(SplitString(CInt(SpeedBox.Text) - 1))
-                    Case 3
-                        daten(Wo, Spalte) = Val(SplitString(CInt(ZusatzBox.Text) - 1))
-                    Case 4
-                        daten(Wo, Spalte) = Val(SplitString(CInt(AutoXBox.Text) - 1))
-                    Case 5
-                        daten(Wo, Spalte) = Val(SplitString(CInt(AutoYBox.Text) - 1))
-                    Case 6
-                        daten(Wo, Spalte) = Val(SplitString(CInt(ObjektXBox.Text) - 1))
-                    Case 7
-                        daten(Wo, Spalte) = Val(SplitString(CInt(ObjektYBox.Text) - 1))
-                    Case 8
-                        daten(Wo, Spalte) = Val(SplitString(CInt(Objekt2XBox.Text) - 1))
-                    Case 9
-                        daten(Wo, Spalte) = Val(SplitString(CInt(Objekt2YBox.Text) - 1))
-                End Select
-                If daten(Wo, Spalte) > DatMax(Spalte) Then DatMax(Spalte) = daten(Wo, Spalte)
-                If daten(Wo, Spalte) < DatMin(Spalte) Then DatMin(Spalte) = daten(Wo, Spalte)
+                        Case 1
+                            ' Column boxes are 1-based like the numbered list, hence the -1. Every row
+                            ' must have at least as many fields as the highest chosen column. Val
+                            ' reads a leading number with '.' as the decimal separator, regardless of
+                            ' culture.
+                            daten(Wo, Spalte) = Val(SplitString(CInt(ZeitBox.Text) - 1))
+                        Case 2
+                            daten(Wo, Spalte) = Val(SplitString(CInt(SpeedBox.Text) - 1))
+                        Case 3
+                            daten(Wo, Spalte) = Val(SplitString(CInt(ZusatzBox.Text) - 1))
+                        Case 4
+                            daten(Wo, Spalte) = Val(SplitString(CInt(AutoXBox.Text) - 1))
+                        Case 5
+                            daten(Wo, Spalte) = Val(SplitString(CInt(AutoYBox.Text) - 1))
+                        Case 6
+                            daten(Wo, Spalte) = Val(SplitString(CInt(ObjektXBox.Text) - 1))
+                        Case 7
+                            daten(Wo, Spalte) = Val(SplitString(CInt(ObjektYBox.Text) - 1))
+                        Case 8
+                            daten(Wo, Spalte) = Val(SplitString(CInt(Objekt2XBox.Text) - 1))
+                        Case 9
+                            daten(Wo, Spalte) = Val(SplitString(CInt(Objekt2YBox.Text) - 1))
+                    End Select
+                    If daten(Wo, Spalte) > DatMax(Spalte) Then DatMax(Spalte) = daten(Wo, Spalte)
+                    If daten(Wo, Spalte) < DatMin(Spalte) Then DatMin(Spalte) = daten(Wo, Spalte)
 
-            Next
-        End While
-        NDaten = Wo
+                Next
+            End While
+            NDaten = Wo
 
-        If NDaten > 0 Then
-            ' Takt is the mean sample interval in ms, taken from the first and last time stamps.
-            ' Example: 1000 rows running from 0 to 9990 ms give 9990 / 999 = 10 ms. All playback
-            ' step sizes divide by it.
-            Takt = (daten(NDaten, 1) - daten(1, 1)) / (NDaten - 1)
-            MesstaktLabel.Text = Takt.ToString("###") & " ms."
-            AnzeigeAnzahlLabel.Text = NDaten.ToString("############") & " Werte."
-        End If ' Schliessen Datei
-        Lesen.Close()
+            If NDaten > 0 Then
+                ' Takt is the mean sample interval in ms, taken from the first and last time stamps.
+                ' Example: 1000 rows running from 0 to 9990 ms give 9990 / 999 = 10 ms. All playback
+                ' step sizes divide by it.
+                Takt = (daten(NDaten, 1) - daten(1, 1)) / (NDaten - 1)
+                MesstaktLabel.Text = Takt.ToString("###") & " ms."
+                AnzeigeAnzahlLabel.Text = NDaten.ToString("############") & " Werte."
+            End If ' Schliessen Datei
+        Finally
+            Lesen.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -623,8 +630,12 @@ Public Class Form1
 
             SpeedUnitX = Fix(NDaten / speedbreit) + 1
             ' Pixels per speed unit. Example: speeds 0..150 km/h on 100 px give about 0.67 px per
-            ' km/h.
-            SpeedFaktorY = speedhoch / (DatMax(2) - DatMin(2))
+            ' km/h. A constant speed would divide by zero, so the factor is set to 0 and every bar
+            ' gets the minimum height.
+            If DatMax(2) - DatMin(2) > 0 Then
+                SpeedFaktorY = speedhoch / (DatMax(2) - DatMin(2))
+            Else : SpeedFaktorY = 0
+            End If
 
             ' schalten der ersten spalte piccturebox
             For Lauf = 1 To speedbreit
@@ -642,9 +653,9 @@ Public Class Form1
             SpeedMinLabel.Text = CInt(DatMin(2))
             ZeitMinLabel.Text = CInt(DatMin(1) / 1000)
             ZeitMaxLabel.Text = CInt(DatMax(1) / 1000)
-            ' Half the time span in seconds: ms divided by 1000 and then by 2. Example: 0..600000
-            ' ms shows 300.
-            ZeitMittLabel.Text = CInt((DatMax(1) - DatMin(1)) / 2000)
+            ' Middle of the time span in seconds: the sum of both ends in ms divided by 1000 and
+            ' then by 2. Example: 0..600000 ms shows 300.
+            ZeitMittLabel.Text = CInt((DatMax(1) + DatMin(1)) / 2000)
             SpeedPictureBox.Image = MalBild
 
             ' plotten der Zusatzdaten 
@@ -677,9 +688,17 @@ Public Class Form1
             KarteyMinLabel.Text = CInt(DatMin(5))
             KarteYMaxLabel.Text = CInt(DatMax(5))
 
-            ' Faktor
-            faktorkarteX = KartePictureBox.Width / (DatMax(4) - DatMin(4))
-            faktorkarteY = KartePictureBox.Height / (DatMax(5) - DatMin(5))
+            ' Faktor; equal limits would divide by zero, so the factor falls back to 1.
+            If DatMax(4) = DatMin(4) Then
+                faktorkarteX = 1
+            Else
+                faktorkarteX = KartePictureBox.Width / (DatMax(4) - DatMin(4))
+            End If
+            If DatMax(5) = DatMin(5) Then
+                faktorkarteY = 1
+            Else
+                faktorkarteY = KartePictureBox.Height / (DatMax(5) - DatMin(5))
+            End If
             ' erster punkt
             Dim xneu As Integer
             Dim xalt As Integer
