@@ -185,7 +185,7 @@ Public Class Form1
         LadeDialog.ShowDialog()
     End Sub
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles RouteTimer.Tick
+    Private Sub RouteTimer_Tick(sender As Object, e As EventArgs) Handles RouteTimer.Tick
 
         ' Ausgabe der weiteren Werte des Abspielvorgangs'
         WoRoute = WoRoute + Schrittroute
