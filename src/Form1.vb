@@ -356,19 +356,19 @@ Public Class Form1
         ' hier ist die abhängigkeit des malens vom Abspielen der karte
         If Takt <= 0 Then Exit Sub
         If MalenAktiv = False Then
-            Dim calori As Integer
-            Dim caloristart As Integer = Val(StartSprungBox.Text)
-            Dim calorispiel As Integer = Val(StoppSprungBox.Text)
+            Dim Zeile As Integer
+            Dim Startzeile As Integer = Val(StartSprungBox.Text)
+            Dim Stoppzeile As Integer = Val(StoppSprungBox.Text)
             ' zuerst einmal das skalieren der Achsen des Balkendiagrams übernehmen
-            MalXMax = daten(caloristart, 4)
-            MalXMin = daten(caloristart, 4)
-            MalYMax = daten(caloristart, 5)
-            MalYMin = daten(caloristart, 5)
-            For calori = caloristart To calorispiel
-                If daten(calori, 4) > MalXMax Then MalXMax = daten(calori, 4)
-                If daten(calori, 5) > MalYMax Then MalYMax = daten(calori, 5)
-                If daten(calori, 4) < MalXMin Then MalXMin = daten(calori, 4)
-                If daten(calori, 5) < MalYMin Then MalYMin = daten(calori, 5)
+            MalXMax = daten(Startzeile, 4)
+            MalXMin = daten(Startzeile, 4)
+            MalYMax = daten(Startzeile, 5)
+            MalYMin = daten(Startzeile, 5)
+            For Zeile = Startzeile To Stoppzeile
+                If daten(Zeile, 4) > MalXMax Then MalXMax = daten(Zeile, 4)
+                If daten(Zeile, 5) > MalYMax Then MalYMax = daten(Zeile, 5)
+                If daten(Zeile, 4) < MalXMin Then MalXMin = daten(Zeile, 4)
+                If daten(Zeile, 5) < MalYMin Then MalYMin = daten(Zeile, 5)
             Next
             FahrMinXLabel.Text = CInt(MalXMax)
             FahrMinYLabel.Text = CInt(MalYMin)
@@ -420,14 +420,14 @@ Public Class Form1
         Dim yneu As Integer
         Dim yalt As Integer
         Dim objektabstand As Double
-        Dim calorstart As Integer = Val(StartSprungBox.Text)
-        Dim calorstopp As Integer = Val(StoppSprungBox.Text)
+        Dim Startzeile As Integer = Val(StartSprungBox.Text)
+        Dim Stoppzeile As Integer = Val(StoppSprungBox.Text)
         ' Startwert:
-        xalt = (fahrenbreit - Fix((daten(calorstart, 4) - MalXMin) * FaktormalenX))
-        yalt = (fahrenhoch - Fix((daten(calorstart, 5) - MalYMin) * FaktorMalenY))
+        xalt = (fahrenbreit - Fix((daten(Startzeile, 4) - MalXMin) * FaktormalenX))
+        yalt = (fahrenhoch - Fix((daten(Startzeile, 5) - MalYMin) * FaktorMalenY))
         ' The curve uses every 10th row after the start, so it may end up to 9 rows short of
-        ' calorstopp.
-        For i = (calorstart + 1) To calorstopp Step 10
+        ' Stoppzeile.
+        For i = (Startzeile + 1) To Stoppzeile Step 10
             xneu = (fahrenbreit - Fix((daten(i, 4) - MalXMin) * FaktormalenX))
             yneu = (fahrenhoch - Fix((daten(i, 5) - MalYMin) * FaktorMalenY))
             MalFahrenGrafik.DrawLine(kartepen, xalt, yalt, xneu, yneu)
