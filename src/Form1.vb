@@ -477,18 +477,17 @@ Public Class Form1
         Lesen = My.Computer.FileSystem.OpenTextFileReader(LadeDialog.FileName)
         DateinameLabel.Text = LadeDialog.FileName
         VariablenBox.Items.Clear()
-        Dim dummy As String
-        dummy = Lesen.ReadLine
+        Dim Kopfzeile As String
+        Kopfzeile = Lesen.ReadLine
         ' Anzeige der Variablen
         ' erste Zeile nach Trennzeichen ; in einen array
-        Dim sika() As String
+        Dim Spaltennamen() As String
         ' The column numbers shown in the list start at 1; these are the numbers the user types
         ' into the column boxes.
-        sika = Split(dummy, ";") ' Ist bei den Daten aus rb5 das Trennzeichen
-        Dim Wo, zeile As Integer
-        For zeile = 0 To sika.Length - 1
-            Wo = zeile + 1
-            VariablenBox.Items.Add(Wo.ToString("##") & " " & sika(zeile))
+        Spaltennamen = Split(Kopfzeile, ";") ' Ist bei den Daten aus rb5 das Trennzeichen
+        Dim Spalte As Integer
+        For Spalte = 0 To Spaltennamen.Length - 1
+            VariablenBox.Items.Add((Spalte + 1).ToString("##") & " " & Spaltennamen(Spalte))
         Next
         Lesen.Close()
     End Sub
