@@ -296,12 +296,12 @@ Public Class Form1
     Private Sub SkalierKnopf_Click(sender As Object, e As EventArgs) Handles SkalierKnopf.Click
         ' Hier wird das Skalieren der Balkenanzeige vorgezogen'
         If Takt <= 0 Then Exit Sub
-        MalXMax = (Val(FahrMinXLabel.Text))
-        MalYMax = (Val(FahrMaxYLabel.Text))
+        MalXMax = Val(FahrMinXLabel.Text)
+        MalYMax = Val(FahrMaxYLabel.Text)
 
 
-        MalXMin = (Val(FahrMaxXLabel.Text))
-        MalYMin = (Val(FahrMinYLabel.Text))
+        MalXMin = Val(FahrMaxXLabel.Text)
+        MalYMin = Val(FahrMinYLabel.Text)
         If MalXMax = MalXMin Then
             FaktormalenX = 1
         Else
@@ -318,9 +318,9 @@ Public Class Form1
         Dim i, xalt, xneu, yalt, yneu As Integer
         ' The box text is converted implicitly to a row index, so it must hold a whole number
         ' within 1..NDaten.
-        xalt = (fahrenbreit - Fix((daten(StartSprungBox.Text.ToString, 4) - MalXMin) * FaktormalenX))
-        yalt = (fahrenhoch - Fix((daten(StartSprungBox.Text.ToString, 5) - MalYMin) * FaktorMalenY))
-        For i = StartSprungBox.Text.ToString To StoppSprungBox.Text.ToString Step 10
+        xalt = (fahrenbreit - Fix((daten(StartSprungBox.Text, 4) - MalXMin) * FaktormalenX))
+        yalt = (fahrenhoch - Fix((daten(StartSprungBox.Text, 5) - MalYMin) * FaktorMalenY))
+        For i = StartSprungBox.Text To StoppSprungBox.Text Step 10
             xneu = (fahrenbreit - Fix((daten(i, 4) - MalXMin) * FaktormalenX))
             yneu = (fahrenhoch - Fix((daten(i, 5) - MalYMin) * FaktorMalenY))
             MalFahrenGrafik.DrawLine(kartepen, xalt, yalt, xneu, yneu)
