@@ -1,6 +1,3 @@
-Imports System.ComponentModel
-Imports System.Reflection
-
 ''' <summary>
 ''' One test for each job of Form1, driven through its buttons. The CSV is written by the tests:
 ''' row r has time (r - 1) * 10 ms, speed r Mod 101, extra channel r / 2, car at (1000 + 10 r,

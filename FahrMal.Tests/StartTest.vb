@@ -1,5 +1,3 @@
-Imports System.Diagnostics
-
 Public Class StartTest
     ''' <summary>
     ''' Starts the built FahrMal.exe as the README does and waits for its main window under the
